@@ -184,13 +184,13 @@ Public Class Admission
         ' 1-1-next year and December gives 1-3-next year. Months 1 to 9 add 3 in the same year, so
         ' May gives 1-8.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 11 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 10 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
         Else
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month + 3 & "-" & Datetimeadmin.Value.Year
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month + 3 & "-" & Datetimeadmin.Value.Year
         End If
     End Sub
 
@@ -199,19 +199,19 @@ Public Class Admission
         ' Months 7 to 12 wrap into the next year as month minus 6, so September gives 1-3-next
         ' year. Months 1 to 6 add 6 in the same year.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 11 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 10 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 9 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 8 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
         ElseIf Datetimeadmin.Value.Month = 7 Then
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
         Else
-            DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month + 6 & "-" & Datetimeadmin.Value.Year
+            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month + 6 & "-" & Datetimeadmin.Value.Year
         End If
     End Sub
 
@@ -219,7 +219,7 @@ Public Class Admission
         ' The due date is the 1st of the same month one year later. For example, an admission in
         ' 15-4-2023 gives 1-4-2024.
         feesmode.Text = "Yearly"
-        DateTimePicker2.Text = "1-" & Datetimeadmin.Value.Month & "-" & Datetimeadmin.Value.Year + 1
+        DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month & "-" & Datetimeadmin.Value.Year + 1
     End Sub
 
     Private Sub Btnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnclear.Click
@@ -263,6 +263,7 @@ Public Class Admission
     ''' no box is checked, the label keeps its previous text.
     ''' </summary>
     Private Sub GroupBox4_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox4.Leave
+        If movingFocus Then Exit Sub
         If Checkgym.Checked = True Then
             Lblworkoutlist.Text = "Gym"
         End If
@@ -311,7 +312,19 @@ Public Class Admission
         If Checkgym.Checked = True And Checkcardio.Checked = True And Checkaero.Checked = True And Checkyoga.Checked = True Then
             Lblworkoutlist.Text = "Gym + Cardio + Aerobics + Yoga"
         End If
-        Btnbrowse.Focus()
+        MoveFocus(Btnbrowse)
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono, a Focus call in a Leave handler raises Leave on the control the focus was
+    ''' heading to, which was never entered. The Leave handlers skip such a Leave.
+    ''' </summary>
+    Private movingFocus As Boolean
+
+    Private Sub MoveFocus(ByVal target As Control)
+        movingFocus = True
+        target.Focus()
+        movingFocus = False
     End Sub
 
     ''' <summary>
@@ -319,19 +332,23 @@ Public Class Admission
     ''' phone, alternate phone, admission date.
     ''' </summary>
     Private Sub GroupBox5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox5.Leave
-        DateTimePicker1.Focus()
+        If movingFocus Then Exit Sub
+        MoveFocus(DateTimePicker1)
     End Sub
 
     Private Sub DateTimePicker1_leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.Leave
-        Txtaddress.Focus()
+        If movingFocus Then Exit Sub
+        MoveFocus(Txtaddress)
     End Sub
 
     Private Sub Txtaddress_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtaddress.Leave
-        TextBox1.Focus()
+        If movingFocus Then Exit Sub
+        MoveFocus(TextBox1)
     End Sub
 
     Private Sub GroupBox11_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox11.Leave
-        Txtpno.Focus()
+        If movingFocus Then Exit Sub
+        MoveFocus(Txtpno)
     End Sub
 
     Private Sub Txtname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txtname.KeyPress
@@ -360,13 +377,14 @@ Public Class Admission
     End Sub
 
     Private Sub Txtpno_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtpno.Leave
+        If movingFocus Then Exit Sub
         ' CChar takes only the first character. Together with the trimmed length of 10, this
         ' blocks leaving the field until the check passes.
         If Char.IsNumber(CChar(Txtpno.Text)) And Len(Trim(Txtpno.Text)) = 10 Then
-            Txtpno2.Focus()
+            MoveFocus(Txtpno2)
         Else
             MessageBox.Show("لطفا شماره 10 رقمی را وارد کنید", "نه حروف الفبا  !", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Txtpno.Focus()
+            MoveFocus(Txtpno)
         End If
     End Sub
 
@@ -382,12 +400,13 @@ Public Class Admission
     End Sub
 
     Private Sub Txtpno2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtpno2.Leave
+        If movingFocus Then Exit Sub
         ' Only the first character is tested here, and the length is not checked.
         If Char.IsNumber(CChar(Txtpno2.Text)) Then
-            Datetimeadmin.Focus()
+            MoveFocus(Datetimeadmin)
         Else
             MessageBox.Show("لطفا شماره 10 رقمی را وارد کنید", "نه حروف الفبا  !", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Txtpno2.Focus()
+            MoveFocus(Txtpno2)
         End If
     End Sub
 

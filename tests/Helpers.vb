@@ -36,6 +36,56 @@ Module Helpers
         Return result
     End Function
 
+    ''' <summary>Answers the next file dialog with this path, as a user types it and presses Open.</summary>
+    Sub ChooseFile(ByVal dialog As FileDialog, ByVal path As String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialogForm As Form = DialogField(dialog, "form")
+                                   If dialogForm IsNot Nothing AndAlso dialogForm.Visible Then
+                                       timer.Dispose()
+                                       CType(DialogField(dialog, "fileNameComboBox"), ComboBox).Text = path
+                                       CType(DialogField(dialog, "openSaveButton"), Button).PerformClick()
+                                   End If
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Private Function DialogField(ByVal dialog As FileDialog, ByVal name As String) As Object
+        Return GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
+    End Function
+
+    ''' <summary>Writes a small PNG picture to a new file and returns its path.</summary>
+    Function NewPhoto() As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        Using picture As New Drawing.Bitmap(4, 4)
+            picture.Save(path, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>Fills every field of the admission form as a user does, with an admission date in December.</summary>
+    Sub FillMember(ByVal form As Admission, ByVal name As String)
+        form.Txtname.Text = name
+        form.Radiomale.Checked = True
+        form.DateTimePicker1.Value = New Date(1990, 5, 20)
+        form.Txtaddress.Text = "Tehran"
+        form.TextBox1.Text = "180"
+        form.TextBox2.Text = "75"
+        form.Txtpno.Text = "0912345678"
+        form.Txtpno2.Text = "0211234567"
+        form.Datetimeadmin.Value = New Date(2024, 12, 15)
+        form.Radioam.Checked = True
+        form.Radionewmember.Checked = True
+        form.Checkgym.Focus()
+        form.Checkgym.Checked = True
+        form.Txtreceiptno.Focus()
+        ChooseFile(form.OpenFileDialog1, NewPhoto())
+        form.Btnbrowse.PerformClick()
+        form.Radiofeesmonthly.Checked = True
+        form.Txtreceiptno.Text = "55"
+        form.Txtfeesans.Text = "300000"
+    End Sub
+
     Function OpenForm() As Admission
         Dim form As New Admission
         form.Show()
