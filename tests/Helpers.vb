@@ -36,9 +36,15 @@ Module Helpers
         Return result
     End Function
 
-    ''' <summary>Answers the next file dialog with this path, as a user types it and presses Open.</summary>
+    ''' <summary>
+    ''' Answers the next file dialog with this path, as a user types it and presses Open. The dialog
+    ''' opens on an empty folder, and each file the tests make stands in a folder of its own, for
+    ''' Mono's dialog can hang when Open is pressed while it still makes thumbnails of the pictures
+    ''' in its folder.
+    ''' </summary>
     Sub ChooseFile(ByVal dialog As FileDialog, ByVal path As String)
-        Dim timer As New Timer With {.Interval = 50}
+        dialog.InitialDirectory = NewFolder()
+        Dim timer As New Timer With {.Interval = 500}
         AddHandler timer.Tick, Sub()
                                    Dim dialogForm As Form = DialogField(dialog, "form")
                                    If dialogForm IsNot Nothing AndAlso dialogForm.Visible Then
@@ -54,11 +60,11 @@ Module Helpers
         Return GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
     End Function
 
-    ''' <summary>Writes a small PNG picture to a new file and returns its path.</summary>
-    Function NewPhoto() As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+    ''' <summary>Writes a small picture in this format to a new file and returns its path.</summary>
+    Function NewPhoto(ByVal format As Drawing.Imaging.ImageFormat) As String
+        Dim path As String = IO.Path.Combine(NewFolder(), "photo." & format.ToString())
         Using picture As New Drawing.Bitmap(4, 4)
-            picture.Save(path, Drawing.Imaging.ImageFormat.Png)
+            picture.Save(path, format)
         End Using
         Return path
     End Function
@@ -79,11 +85,23 @@ Module Helpers
         form.Checkgym.Focus()
         form.Checkgym.Checked = True
         form.Txtreceiptno.Focus()
-        ChooseFile(form.OpenFileDialog1, NewPhoto())
+        ChooseFile(form.OpenFileDialog1, NewPhoto(Drawing.Imaging.ImageFormat.Png))
         form.Btnbrowse.PerformClick()
         form.Radiofeesmonthly.Checked = True
         form.Txtreceiptno.Text = "55"
         form.Txtfeesans.Text = "300000"
+    End Sub
+
+    Function NewFolder() As String
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+    End Function
+
+    ''' <summary>Types these keys into the control as a user does, each one a character message.</summary>
+    Sub TypeKeys(ByVal control As Control, ByVal keys As String)
+        control.Focus()
+        For Each key As Char In keys
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {Message.Create(control.Handle, &H102, New IntPtr(AscW(key)), IntPtr.Zero)})
+        Next
     End Sub
 
     Function OpenForm() As Admission
