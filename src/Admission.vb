@@ -63,8 +63,11 @@ Public Class Admission
     Private Sub ShowPhoto1()
         If Label1.Text <> "" Then
             Try
-                ' Image.FromFile keeps the file open while the image is shown.
+                ' Image.FromFile keeps the file open while the image is shown, so the image shown
+                ' before is disposed.
+                Dim oldPhoto As Image = Picturephoto.Image
                 Picturephoto.Image = Image.FromFile(Label1.Text)
+                If oldPhoto IsNot Nothing Then oldPhoto.Dispose()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "خطا در بارگذاری عکس", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -169,12 +172,11 @@ Public Class Admission
     Private Sub Radiofeesmonthly_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Radiofeesmonthly.CheckedChanged
         feesmode.Text = "Monthly"
         ' The next fee date is always the 1st of the following month. December wraps to January of
-        ' the next year. For example, an admission in December 2023 gives "1- 1-2024". The string
-        ' is converted with the current culture's date parsing.
+        ' the next year. For example, an admission in December 2023 gives 1-1-2024.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Value = "1- " & Datetimeadmin.Value.Month - 11 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 11, 1)
         Else
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month + 1 & "-" & Datetimeadmin.Value.Year
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 1, 1)
         End If
     End Sub
 
@@ -184,13 +186,13 @@ Public Class Admission
         ' 1-1-next year and December gives 1-3-next year. Months 1 to 9 add 3 in the same year, so
         ' May gives 1-8.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
         ElseIf Datetimeadmin.Value.Month = 11 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
         ElseIf Datetimeadmin.Value.Month = 10 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 9 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
         Else
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month + 3 & "-" & Datetimeadmin.Value.Year
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 3, 1)
         End If
     End Sub
 
@@ -199,19 +201,19 @@ Public Class Admission
         ' Months 7 to 12 wrap into the next year as month minus 6, so September gives 1-3-next
         ' year. Months 1 to 6 add 6 in the same year.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 11 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 10 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 9 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 8 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 7 Then
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month - 6 & "-" & Datetimeadmin.Value.Year + 1
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         Else
-            DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month + 6 & "-" & Datetimeadmin.Value.Year
+            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 6, 1)
         End If
     End Sub
 
@@ -219,7 +221,7 @@ Public Class Admission
         ' The due date is the 1st of the same month one year later. For example, an admission in
         ' 15-4-2023 gives 1-4-2024.
         feesmode.Text = "Yearly"
-        DateTimePicker2.Value = "1-" & Datetimeadmin.Value.Month & "-" & Datetimeadmin.Value.Year + 1
+        DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month, 1)
     End Sub
 
     Private Sub Btnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnclear.Click
@@ -300,6 +302,15 @@ Public Class Admission
         If Checkyoga.Checked = True And Checkaero.Checked = True Then
             Lblworkoutlist.Text = "Yoga + Aerobics"
         End If
+        If Checkyoga.Checked = True And Checkcardio.Checked = True Then
+            Lblworkoutlist.Text = "Yoga + Cardio"
+        End If
+        If Checkcardio.Checked = True And Checkaero.Checked = True Then
+            Lblworkoutlist.Text = "Cardio + Aerobics"
+        End If
+        If Checkyoga.Checked = True And Checkcardio.Checked = True And Checkaero.Checked = True Then
+            Lblworkoutlist.Text = "Yoga + Cardio + Aerobics"
+        End If
         If Checkgym.Checked = True And Checkyoga.Checked = True And Checkcardio.Checked = True Then
             Lblworkoutlist.Text = "Gym + Yoga + Cardio"
         End If
@@ -311,6 +322,15 @@ Public Class Admission
         End If
         If Checkgym.Checked = True And Checkcardio.Checked = True And Checkaero.Checked = True And Checkyoga.Checked = True Then
             Lblworkoutlist.Text = "Gym + Cardio + Aerobics + Yoga"
+        End If
+        If CheckPT.Checked = True And Checkyoga.Checked = True Then
+            Lblworkoutlist.Text = "Personal Trainer + Yoga"
+        End If
+        If CheckPT.Checked = True And Checkaero.Checked = True Then
+            Lblworkoutlist.Text = "Personal Trainer + Aerobics"
+        End If
+        If CheckPT.Checked = True And Checkyoga.Checked = True And Checkaero.Checked = True Then
+            Lblworkoutlist.Text = "Personal Trainer + Yoga + Aerobics"
         End If
         MoveFocus(Btnbrowse)
     End Sub
@@ -401,8 +421,9 @@ Public Class Admission
 
     Private Sub Txtpno2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtpno2.Leave
         If movingFocus Then Exit Sub
-        ' Only the first character is tested here, and the length is not checked.
-        If Char.IsNumber(CChar(Txtpno2.Text)) Then
+        ' The alternate phone is optional, so an empty field passes. Otherwise only the first
+        ' character is tested here, and the length is not checked.
+        If Txtpno2.Text = "" Or Char.IsNumber(CChar(Txtpno2.Text)) Then
             MoveFocus(Datetimeadmin)
         Else
             MessageBox.Show("لطفا شماره 10 رقمی را وارد کنید", "نه حروف الفبا  !", MessageBoxButtons.OK, MessageBoxIcon.Error)

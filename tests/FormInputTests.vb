@@ -45,14 +45,21 @@ Public Class FormInputTests
     <InlineData("Half Yearly", 3, "2024-09-01")>
     <InlineData("Yearly", 4, "2025-04-01")>
     Sub FeeModeSetsTheNextFeeDate(ByVal mode As String, ByVal month As Integer, ByVal nextFeeDate As String)
-        NewDatabase()
-        Dim form As Admission = OpenForm()
-        form.Datetimeadmin.Value = New Date(2024, month, 15)
-        Dim radios As RadioButton() = {form.Radiofeesmonthly, form.Radiofeesquarterly, form.Radiofeeshalfyearly, form.Radiofeesyearly}
-        radios(Array.IndexOf({"Monthly", "Quarterly", "Half Yearly", "Yearly"}, mode)).Checked = True
-        Assert.Equal(mode, form.feesmode.Text)
-        Assert.Equal(Date.Parse(nextFeeDate), form.DateTimePicker2.Value.Date)
-        form.Dispose()
+        ' On a machine whose culture reads dates month first, too.
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            NewDatabase()
+            Dim form As Admission = OpenForm()
+            form.Datetimeadmin.Value = New Date(2024, month, 15)
+            Dim radios As RadioButton() = {form.Radiofeesmonthly, form.Radiofeesquarterly, form.Radiofeeshalfyearly, form.Radiofeesyearly}
+            radios(Array.IndexOf({"Monthly", "Quarterly", "Half Yearly", "Yearly"}, mode)).Checked = True
+            Assert.Equal(mode, form.feesmode.Text)
+            Assert.Equal(Date.Parse(nextFeeDate), form.DateTimePicker2.Value.Date)
+            form.Dispose()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Theory>
@@ -61,6 +68,12 @@ Public Class FormInputTests
     <InlineData("gym cardio PT", "Personal Trainer")>
     <InlineData("gym yoga cardio aero", "Gym + Cardio + Aerobics + Yoga")>
     <InlineData("yoga aero", "Yoga + Aerobics")>
+    <InlineData("yoga cardio", "Yoga + Cardio")>
+    <InlineData("cardio aero", "Cardio + Aerobics")>
+    <InlineData("yoga cardio aero", "Yoga + Cardio + Aerobics")>
+    <InlineData("gym PT yoga", "Personal Trainer + Yoga")>
+    <InlineData("PT aero", "Personal Trainer + Aerobics")>
+    <InlineData("cardio PT yoga aero", "Personal Trainer + Yoga + Aerobics")>
     Sub LeavingTheWorkoutBoxSetsTheWorkout(ByVal boxes As String, ByVal workout As String)
         NewDatabase()
         Dim form As Admission = OpenForm()
@@ -166,6 +179,14 @@ Public Class FormInputTests
         form.Datetimeadmin.Focus()
         Assert.Same(form.Txtpno2, form.ActiveControl)
 
+        ' The alternate phone is optional: left empty, it passes.
+        Using answers As New MessageBoxAnswers()
+            form.Txtaddress.Focus()
+            Assert.Empty(answers.Texts)
+        End Using
+        Assert.Same(form.Datetimeadmin, form.ActiveControl)
+        form.Txtpno2.Focus()
+        form.Txtpno2.Text = "+982112345678"
         Using answers As New MessageBoxAnswers("OK")
             form.Txtaddress.Focus()
             Assert.Single(answers.Texts)
