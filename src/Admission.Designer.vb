@@ -86,7 +86,7 @@ Partial Class Admission
         Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
         Me.Btnexit = New System.Windows.Forms.Button()
-        Me.Btnclear = New System.Windows.Forms.Button()
+        Me.Btnedit = New System.Windows.Forms.Button()
         Me.Btnnew = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -755,7 +755,7 @@ Partial Class Admission
         'GroupBox10
         '
         Me.GroupBox10.Controls.Add(Me.Btnexit)
-        Me.GroupBox10.Controls.Add(Me.Btnclear)
+        Me.GroupBox10.Controls.Add(Me.Btnedit)
         Me.GroupBox10.Controls.Add(Me.Btnnew)
         Me.GroupBox10.Location = New System.Drawing.Point(229, 535)
         Me.GroupBox10.Name = "GroupBox10"
@@ -773,15 +773,15 @@ Partial Class Admission
         Me.Btnexit.Text = "خروج"
         Me.Btnexit.UseVisualStyleBackColor = True
         '
-        'Btnclear
+        'Btnedit
         '
-        Me.Btnclear.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Btnclear.Location = New System.Drawing.Point(212, 16)
-        Me.Btnclear.Name = "Btnclear"
-        Me.Btnclear.Size = New System.Drawing.Size(102, 35)
-        Me.Btnclear.TabIndex = 1
-        Me.Btnclear.Text = "ویرایش"
-        Me.Btnclear.UseVisualStyleBackColor = True
+        Me.Btnedit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btnedit.Location = New System.Drawing.Point(212, 16)
+        Me.Btnedit.Name = "Btnedit"
+        Me.Btnedit.Size = New System.Drawing.Size(102, 35)
+        Me.Btnedit.TabIndex = 1
+        Me.Btnedit.Text = "ویرایش"
+        Me.Btnedit.UseVisualStyleBackColor = True
         '
         'Btnnew
         '
@@ -952,7 +952,7 @@ Partial Class Admission
     Friend WithEvents Lblreceiptno As System.Windows.Forms.Label
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents Btnexit As System.Windows.Forms.Button
-    Friend WithEvents Btnclear As System.Windows.Forms.Button
+    Friend WithEvents Btnedit As System.Windows.Forms.Button
     Friend WithEvents Btnnew As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog

@@ -224,11 +224,11 @@ Public Class Admission
         DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month, 1)
     End Sub
 
-    Private Sub Btnclear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnclear.Click
+    Private Sub Btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnedit.Click
         GroupBox12.Visible = True
         ' The button is disabled after the first click so that member names are not added to the
         ' list a second time. Names come from column 1, so duplicate names appear twice.
-        Btnclear.Enabled = False
+        Btnedit.Enabled = False
         Try
             Dim oread As New OleDb.OleDbCommand("Select * from admission", om)
             om.Open()

@@ -61,10 +61,10 @@ Public Class MemberRecordTests
         Execute("Insert into admission (ID, M_name) values (?, ?)", 1, "Ali")
         Execute("Insert into admission (ID, M_name) values (?, ?)", 2, "Sara")
         Dim form As Admission = OpenForm()
-        form.Btnclear.PerformClick()
+        form.Btnedit.PerformClick()
         Assert.True(form.GroupBox12.Visible)
         Assert.Equal(New Object() {"Ali", "Sara"}, form.ComboBox1.Items.Cast(Of Object)())
-        Assert.False(form.Btnclear.Enabled)
+        Assert.False(form.Btnedit.Enabled)
         form.Dispose()
     End Sub
 
@@ -80,7 +80,7 @@ Public Class MemberRecordTests
 
     Private Function PickMember(ByVal name As String) As Admission
         Dim form As Admission = OpenForm()
-        form.Btnclear.PerformClick()
+        form.Btnedit.PerformClick()
         form.ComboBox1.SelectedItem = name
         Application.DoEvents()
         Return form
