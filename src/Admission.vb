@@ -7,17 +7,17 @@ Public Class Admission
         Checkaero.Visible = False
         GroupBox12.Visible = False
         Try
-            Dim ocountseat As New OleDb.OleDbCommand("Select * from admission", om)
+            Dim ocountform As New OleDb.OleDbCommand("Select * from admission", om)
             om.Open()
             ' Every row is read and Label2 keeps column 0 of the last row returned, so the next
             ' form number is that row's ID plus 1. On an empty table, Label2 stays "", Val gives
             ' 0, and the first form number is 1.
-            Dim oseats As OleDb.OleDbDataReader = ocountseat.ExecuteReader()
-            While oseats.Read
-                Label2.Text = oseats(0)
+            Dim oforms As OleDb.OleDbDataReader = ocountform.ExecuteReader()
+            While oforms.Read
+                Label2.Text = oforms(0)
             End While
             Label2.Text = Val(Label2.Text) + 1
-            oseats.Close()
+            oforms.Close()
             om.Close()
 
             Dim oads As New OleDb.OleDbDataAdapter("Select * from admission", om)
