@@ -77,11 +77,9 @@ Public Class Admission
     End Sub
 
     Private Sub Btnnew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnnew.Click
-        Dim I As Integer
-        I = MsgBox("آیا می خواهید جزئیات ذخیره شوند؟", MsgBoxStyle.OkCancel, Me.Text)
-        ' MsgBox returns 1 for OK. Cancel only clears the text boxes, and the radio and check
+        ' Cancel only clears the text boxes, and the radio and check
         ' selections stay.
-        If I = 1 Then
+        If MsgBox("آیا می خواهید جزئیات ذخیره شوند؟", MsgBoxStyle.OkCancel, Me.Text) = vbOK Then
             ' The checks run in form order, and only the first missing field is reported. The
             ' hidden labels gender, batch, member, feesmode and Label1 are "" until a choice is
             ' made.
@@ -248,9 +246,7 @@ Public Class Admission
 
     Private Sub Btnexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnexit.Click
         Btnexit.Focus()
-        Dim I As Integer
-        I = MsgBox("آیا می خواهید خارج شوید؟", MsgBoxStyle.YesNo, Me.Text)
-        If I = vbYes Then
+        If MsgBox("آیا می خواهید خارج شوید؟", MsgBoxStyle.YesNo, Me.Text) = vbYes Then
             Me.Close()
         Else
             ' Answering No keeps the form open.
