@@ -25,12 +25,12 @@ Partial Class Admission
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Admission))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox11 = New System.Windows.Forms.GroupBox()
-        Me.TextBox2 = New System.Windows.Forms.TextBox()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Txtweight = New System.Windows.Forms.TextBox()
+        Me.Txtheight = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Datetimebirth = New System.Windows.Forms.DateTimePicker()
         Me.batch = New System.Windows.Forms.Label()
         Me.gender = New System.Windows.Forms.Label()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
@@ -83,7 +83,7 @@ Partial Class Admission
         Me.Lblfeestitle = New System.Windows.Forms.Label()
         Me.Btnbrowse = New System.Windows.Forms.Button()
         Me.Picturephoto = New System.Windows.Forms.PictureBox()
-        Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.Datetimenextfees = New System.Windows.Forms.DateTimePicker()
         Me.GroupBox10 = New System.Windows.Forms.GroupBox()
         Me.Btnexit = New System.Windows.Forms.Button()
         Me.Btnedit = New System.Windows.Forms.Button()
@@ -114,7 +114,7 @@ Partial Class Admission
         '
         Me.GroupBox1.Controls.Add(Me.GroupBox11)
         Me.GroupBox1.Controls.Add(Me.Label4)
-        Me.GroupBox1.Controls.Add(Me.DateTimePicker1)
+        Me.GroupBox1.Controls.Add(Me.Datetimebirth)
         Me.GroupBox1.Controls.Add(Me.batch)
         Me.GroupBox1.Controls.Add(Me.gender)
         Me.GroupBox1.Controls.Add(Me.GroupBox4)
@@ -145,8 +145,8 @@ Partial Class Admission
         '
         'GroupBox11
         '
-        Me.GroupBox11.Controls.Add(Me.TextBox2)
-        Me.GroupBox11.Controls.Add(Me.TextBox1)
+        Me.GroupBox11.Controls.Add(Me.Txtweight)
+        Me.GroupBox11.Controls.Add(Me.Txtheight)
         Me.GroupBox11.Controls.Add(Me.Label6)
         Me.GroupBox11.Controls.Add(Me.Label5)
         Me.GroupBox11.Location = New System.Drawing.Point(378, 113)
@@ -155,19 +155,19 @@ Partial Class Admission
         Me.GroupBox11.TabIndex = 25
         Me.GroupBox11.TabStop = False
         '
-        'TextBox2
+        'Txtweight
         '
-        Me.TextBox2.Location = New System.Drawing.Point(64, 41)
-        Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(57, 22)
-        Me.TextBox2.TabIndex = 3
+        Me.Txtweight.Location = New System.Drawing.Point(64, 41)
+        Me.Txtweight.Name = "Txtweight"
+        Me.Txtweight.Size = New System.Drawing.Size(57, 22)
+        Me.Txtweight.TabIndex = 3
         '
-        'TextBox1
+        'Txtheight
         '
-        Me.TextBox1.Location = New System.Drawing.Point(64, 14)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(57, 22)
-        Me.TextBox1.TabIndex = 2
+        Me.Txtheight.Location = New System.Drawing.Point(64, 14)
+        Me.Txtheight.Name = "Txtheight"
+        Me.Txtheight.Size = New System.Drawing.Size(57, 22)
+        Me.Txtheight.TabIndex = 2
         '
         'Label6
         '
@@ -197,14 +197,14 @@ Partial Class Admission
         Me.Label4.TabIndex = 24
         Me.Label4.Text = "تاریخ تولد"
         '
-        'DateTimePicker1
+        'Datetimebirth
         '
-        Me.DateTimePicker1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker1.Location = New System.Drawing.Point(378, 74)
-        Me.DateTimePicker1.Name = "DateTimePicker1"
-        Me.DateTimePicker1.Size = New System.Drawing.Size(134, 23)
-        Me.DateTimePicker1.TabIndex = 23
+        Me.Datetimebirth.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Datetimebirth.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.Datetimebirth.Location = New System.Drawing.Point(378, 74)
+        Me.Datetimebirth.Name = "Datetimebirth"
+        Me.Datetimebirth.Size = New System.Drawing.Size(134, 23)
+        Me.Datetimebirth.TabIndex = 23
         '
         'batch
         '
@@ -576,7 +576,7 @@ Partial Class Admission
         Me.GroupBox6.Controls.Add(Me.GroupBox8)
         Me.GroupBox6.Controls.Add(Me.Btnbrowse)
         Me.GroupBox6.Controls.Add(Me.Picturephoto)
-        Me.GroupBox6.Controls.Add(Me.DateTimePicker2)
+        Me.GroupBox6.Controls.Add(Me.Datetimenextfees)
         Me.GroupBox6.Location = New System.Drawing.Point(541, 46)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(430, 484)
@@ -743,14 +743,14 @@ Partial Class Admission
         Me.Picturephoto.TabIndex = 0
         Me.Picturephoto.TabStop = False
         '
-        'DateTimePicker2
+        'Datetimenextfees
         '
-        Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker2.Location = New System.Drawing.Point(133, 150)
-        Me.DateTimePicker2.Name = "DateTimePicker2"
-        Me.DateTimePicker2.Size = New System.Drawing.Size(78, 21)
-        Me.DateTimePicker2.TabIndex = 7
-        Me.DateTimePicker2.Value = New Date(2012, 6, 3, 0, 0, 0, 0)
+        Me.Datetimenextfees.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.Datetimenextfees.Location = New System.Drawing.Point(133, 150)
+        Me.Datetimenextfees.Name = "Datetimenextfees"
+        Me.Datetimenextfees.Size = New System.Drawing.Size(78, 21)
+        Me.Datetimenextfees.TabIndex = 7
+        Me.Datetimenextfees.Value = New Date(2012, 6, 3, 0, 0, 0, 0)
         '
         'GroupBox10
         '
@@ -962,13 +962,13 @@ Partial Class Admission
     Friend WithEvents feesmode As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Datetimenextfees As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Datetimebirth As System.Windows.Forms.DateTimePicker
     Friend WithEvents Txtfeesans As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txtweight As System.Windows.Forms.TextBox
+    Friend WithEvents Txtheight As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox

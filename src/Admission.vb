@@ -112,7 +112,7 @@ Public Class Admission
                     ' table's column order: ID, name, gender, address, contno1, contno2, A_date,
                     ' Batch, member, workout, photo, feesmode, fees, receiptno, birthdate, height,
                     ' weight. ComboBox1_SelectedIndexChanged reads the same positions 0 to 16.
-                    For Each value As Object In New Object() {Val(Label2.Text), Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Text, batch.Text, member.Text, Lblworkoutlist.Text, Label1.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, CStr(DateTimePicker1.Value), TextBox1.Text, TextBox2.Text}
+                    For Each value As Object In New Object() {Val(Label2.Text), Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Text, batch.Text, member.Text, Lblworkoutlist.Text, Label1.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, CStr(Datetimebirth.Value), Txtheight.Text, Txtweight.Text}
                         cmdAdmission.Parameters.AddWithValue("?", value)
                     Next
                     om.Open()
@@ -125,7 +125,7 @@ Public Class Admission
                     Dim cmdFees As New OleDb.OleDbCommand("Insert into extrafees values(?,?,?)", om)
                     cmdFees.Parameters.AddWithValue("?", Val(Label2.Text))
                     cmdFees.Parameters.AddWithValue("?", Txtname.Text)
-                    cmdFees.Parameters.AddWithValue("?", DateTimePicker2.Text)
+                    cmdFees.Parameters.AddWithValue("?", Datetimenextfees.Text)
                     om.Open()
                     cmdFees.ExecuteNonQuery()
                     om.Close()
@@ -172,9 +172,9 @@ Public Class Admission
         ' The next fee date is always the 1st of the following month. December wraps to January of
         ' the next year. For example, an admission in December 2023 gives 1-1-2024.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 11, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 11, 1)
         Else
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 1, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 1, 1)
         End If
     End Sub
 
@@ -184,13 +184,13 @@ Public Class Admission
         ' 1-1-next year and December gives 1-3-next year. Months 1 to 9 add 3 in the same year, so
         ' May gives 1-8.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
         ElseIf Datetimeadmin.Value.Month = 11 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
         ElseIf Datetimeadmin.Value.Month = 10 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 9, 1)
         Else
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 3, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 3, 1)
         End If
     End Sub
 
@@ -199,19 +199,19 @@ Public Class Admission
         ' Months 7 to 12 wrap into the next year as month minus 6, so September gives 1-3-next
         ' year. Months 1 to 6 add 6 in the same year.
         If Datetimeadmin.Value.Month = 12 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 11 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 10 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 9 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 8 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         ElseIf Datetimeadmin.Value.Month = 7 Then
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month - 6, 1)
         Else
-            DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 6, 1)
+            Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year, Datetimeadmin.Value.Month + 6, 1)
         End If
     End Sub
 
@@ -219,7 +219,7 @@ Public Class Admission
         ' The due date is the 1st of the same month one year later. For example, an admission in
         ' 15-4-2023 gives 1-4-2024.
         feesmode.Text = "Yearly"
-        DateTimePicker2.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month, 1)
+        Datetimenextfees.Value = New Date(Datetimeadmin.Value.Year + 1, Datetimeadmin.Value.Month, 1)
     End Sub
 
     Private Sub Btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btnedit.Click
@@ -349,17 +349,17 @@ Public Class Admission
     ''' </summary>
     Private Sub GroupBox5_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox5.Leave
         If movingFocus Then Exit Sub
-        MoveFocus(DateTimePicker1)
+        MoveFocus(Datetimebirth)
     End Sub
 
-    Private Sub DateTimePicker1_leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DateTimePicker1.Leave
+    Private Sub Datetimebirth_leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Datetimebirth.Leave
         If movingFocus Then Exit Sub
         MoveFocus(Txtaddress)
     End Sub
 
     Private Sub Txtaddress_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txtaddress.Leave
         If movingFocus Then Exit Sub
-        MoveFocus(TextBox1)
+        MoveFocus(Txtheight)
     End Sub
 
     Private Sub GroupBox11_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBox11.Leave
@@ -427,7 +427,7 @@ Public Class Admission
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
+    Private Sub Txtheight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txtheight.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Exit Sub
         ElseIf Char.IsDigit(e.KeyChar) Then
@@ -435,10 +435,10 @@ Public Class Admission
         End If
         e.Handled = True
         MsgBox("با عرض پوزش فقط ارقام مجاز هستند!!", MsgBoxStyle.Information, "Verify")
-        TextBox1.Focus()
+        Txtheight.Focus()
     End Sub
 
-    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
+    Private Sub Txtweight_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txtweight.KeyPress
         If Char.IsControl(e.KeyChar) Then
             Exit Sub
         ElseIf Char.IsDigit(e.KeyChar) Then
@@ -446,7 +446,7 @@ Public Class Admission
         End If
         e.Handled = True
         MsgBox("با عرض پوزش فقط ارقام مجاز هستند!!", MsgBoxStyle.Information, "Verify")
-        TextBox2.Focus()
+        Txtweight.Focus()
     End Sub
 
     Private Sub Txtreceiptno_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txtreceiptno.KeyPress
@@ -485,7 +485,7 @@ Public Class Admission
             While omread1.Read()
                 Label2.Text = omread1(0)
                 Txtname.Text = omread1(1)
-                DateTimePicker1.Value = omread1(14)
+                Datetimebirth.Value = omread1(14)
                 Txtaddress.Text = omread1(3)
                 Txtpno.Text = omread1(4)
                 Txtpno2.Text = omread1(5)
@@ -493,8 +493,8 @@ Public Class Admission
                 Txtreceiptno.Text = omread1(13)
                 Txtfeesans.Text = omread1(12)
                 Label1.Text = omread1(10)
-                TextBox1.Text = omread1(15)
-                TextBox2.Text = omread1(16)
+                Txtheight.Text = omread1(15)
+                Txtweight.Text = omread1(16)
 
                 gender.Text = omread1(2)
                 ' Any stored value other than "Male" selects female. Checking the radio also fires
@@ -520,7 +520,7 @@ Public Class Admission
                     Radiooldmember.Checked = True
                 End If
                 Lblworkoutlist.Text = omread1(9)
-                ' No fee radio is checked here, so DateTimePicker2 is not recalculated, and the
+                ' No fee radio is checked here, so Datetimenextfees is not recalculated, and the
                 ' extrafees due date is left as it was.
                 feesmode.Text = omread1(11)
 
@@ -546,7 +546,7 @@ Public Class Admission
             ' must list the SET columns in this exact order, with the ID last for the WHERE
             ' clause.
             Dim cmdUpdate As New OleDb.OleDbCommand("Update admission set M_name=?,gender=?,address=?,contno1=?,contno2=?,A_date=?,Batch=?,member=?,workout=?,photo=?,feesmode=?,fees=?,receiptno=?,birthdate=?,height=?,weight=? where ID=?", om)
-            For Each value As Object In New Object() {Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Value.Date, batch.Text, member.Text, Lblworkoutlist.Text, Label1.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, DateTimePicker1.Value, TextBox1.Text, TextBox2.Text, Val(Label2.Text)}
+            For Each value As Object In New Object() {Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Value.Date, batch.Text, member.Text, Lblworkoutlist.Text, Label1.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, Datetimebirth.Value, Txtheight.Text, Txtweight.Text, Val(Label2.Text)}
                 cmdUpdate.Parameters.AddWithValue("?", value)
             Next
             om.Open()

@@ -55,7 +55,7 @@ Public Class FormInputTests
             Dim radios As RadioButton() = {form.Radiofeesmonthly, form.Radiofeesquarterly, form.Radiofeeshalfyearly, form.Radiofeesyearly}
             radios(Array.IndexOf({"Monthly", "Quarterly", "Half Yearly", "Yearly"}, mode)).Checked = True
             Assert.Equal(mode, form.feesmode.Text)
-            Assert.Equal(Date.Parse(nextFeeDate), form.DateTimePicker2.Value.Date)
+            Assert.Equal(Date.Parse(nextFeeDate), form.Datetimenextfees.Value.Date)
             form.Dispose()
         Finally
             Threading.Thread.CurrentThread.CurrentCulture = culture
@@ -151,7 +151,7 @@ Public Class FormInputTests
     <Fact>
     Sub NumberFieldsTakeDigitsOnly()
         NewDatabase()
-        For Each field As Func(Of Admission, TextBox) In {Function(f As Admission) f.Txtpno, Function(f As Admission) f.Txtpno2, Function(f As Admission) f.TextBox1, Function(f As Admission) f.TextBox2, Function(f As Admission) f.Txtreceiptno, Function(f As Admission) f.Txtfeesans}
+        For Each field As Func(Of Admission, TextBox) In {Function(f As Admission) f.Txtpno, Function(f As Admission) f.Txtpno2, Function(f As Admission) f.Txtheight, Function(f As Admission) f.Txtweight, Function(f As Admission) f.Txtreceiptno, Function(f As Admission) f.Txtfeesans}
             Dim form As Admission = OpenForm()
             Using answers As New MessageBoxAnswers("OK")
                 TypeKeys(field(form), "12a3")
@@ -205,12 +205,12 @@ Public Class FormInputTests
         Using answers As New MessageBoxAnswers()
             form.Radiomale.Focus()
             form.Txtaddress.Focus()
-            Assert.Same(form.DateTimePicker1, form.ActiveControl)
-            form.TextBox1.Focus()
+            Assert.Same(form.Datetimebirth, form.ActiveControl)
+            form.Txtheight.Focus()
             Assert.Same(form.Txtaddress, form.ActiveControl)
             form.Txtpno.Focus()
-            Assert.Same(form.TextBox1, form.ActiveControl)
-            form.TextBox2.Focus()
+            Assert.Same(form.Txtheight, form.ActiveControl)
+            form.Txtweight.Focus()
             form.Txtpno2.Focus()
             Assert.Same(form.Txtpno, form.ActiveControl)
             Assert.Empty(answers.Texts)

@@ -73,10 +73,10 @@ Module Helpers
     Sub FillMember(ByVal form As Admission, ByVal name As String)
         form.Txtname.Text = name
         form.Radiomale.Checked = True
-        form.DateTimePicker1.Value = New Date(1990, 5, 20)
+        form.Datetimebirth.Value = New Date(1990, 5, 20)
         form.Txtaddress.Text = "Tehran"
-        form.TextBox1.Text = "180"
-        form.TextBox2.Text = "75"
+        form.Txtheight.Text = "180"
+        form.Txtweight.Text = "75"
         form.Txtpno.Text = "0912345678"
         form.Txtpno2.Text = "0211234567"
         form.Datetimeadmin.Value = New Date(2024, 12, 15)

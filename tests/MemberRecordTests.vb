@@ -94,9 +94,9 @@ Public Class MemberRecordTests
         Dim form As Admission = PickMember("Ali Rezaei")
         Assert.Equal("2", form.Label2.Text)
         Assert.Equal("Shiraz", form.Txtaddress.Text)
-        Assert.Equal({"Ali Rezaei", "0912345678", "0211234567", "55", "300000", "180", "75"}, {form.Txtname.Text, form.Txtpno.Text, form.Txtpno2.Text, form.Txtreceiptno.Text, form.Txtfeesans.Text, form.TextBox1.Text, form.TextBox2.Text})
+        Assert.Equal({"Ali Rezaei", "0912345678", "0211234567", "55", "300000", "180", "75"}, {form.Txtname.Text, form.Txtpno.Text, form.Txtpno2.Text, form.Txtreceiptno.Text, form.Txtfeesans.Text, form.Txtheight.Text, form.Txtweight.Text})
         Assert.True(form.Radiomale.Checked And form.Radioam.Checked And form.Radionewmember.Checked)
-        Assert.Equal(New Date(1990, 5, 20), form.DateTimePicker1.Value)
+        Assert.Equal(New Date(1990, 5, 20), form.Datetimebirth.Value)
         Assert.Equal(New Date(2024, 12, 15), form.Datetimeadmin.Value)
         Assert.Equal("Gym", form.Lblworkoutlist.Text)
         Assert.NotNull(form.Picturephoto.Image)
@@ -128,7 +128,7 @@ Public Class MemberRecordTests
         ' The dates Save changes writes as dates read back into the pickers.
         form = PickMember("Ali Karimi")
         Assert.Equal(New Date(2024, 3, 10), form.Datetimeadmin.Value)
-        Assert.Equal(New Date(1990, 5, 20), form.DateTimePicker1.Value)
+        Assert.Equal(New Date(1990, 5, 20), form.Datetimebirth.Value)
         form.Dispose()
     End Sub
 
