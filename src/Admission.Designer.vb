@@ -68,7 +68,7 @@ Partial Class Admission
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.Lbltitle = New System.Windows.Forms.Label()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.photo = New System.Windows.Forms.Label()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
         Me.Txtfeesans = New System.Windows.Forms.TextBox()
         Me.Txtreceiptno = New System.Windows.Forms.TextBox()
@@ -572,7 +572,7 @@ Partial Class Admission
         '
         'GroupBox6
         '
-        Me.GroupBox6.Controls.Add(Me.Label1)
+        Me.GroupBox6.Controls.Add(Me.photo)
         Me.GroupBox6.Controls.Add(Me.GroupBox8)
         Me.GroupBox6.Controls.Add(Me.Btnbrowse)
         Me.GroupBox6.Controls.Add(Me.Picturephoto)
@@ -583,14 +583,14 @@ Partial Class Admission
         Me.GroupBox6.TabIndex = 3
         Me.GroupBox6.TabStop = False
         '
-        'Label1
+        'photo
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(25, 213)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(0, 13)
-        Me.Label1.TabIndex = 3
-        Me.Label1.Visible = False
+        Me.photo.AutoSize = True
+        Me.photo.Location = New System.Drawing.Point(25, 213)
+        Me.photo.Name = "photo"
+        Me.photo.Size = New System.Drawing.Size(0, 13)
+        Me.photo.TabIndex = 3
+        Me.photo.Visible = False
         '
         'GroupBox8
         '
@@ -954,7 +954,7 @@ Partial Class Admission
     Friend WithEvents Btnexit As System.Windows.Forms.Button
     Friend WithEvents Btnedit As System.Windows.Forms.Button
     Friend WithEvents Btnnew As System.Windows.Forms.Button
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents photo As System.Windows.Forms.Label
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents gender As System.Windows.Forms.Label
     Friend WithEvents batch As System.Windows.Forms.Label

@@ -53,20 +53,20 @@ Public Class Admission
         Try
             If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' The file path itself, not the image data, is what is stored in the photo column.
-                Label1.Text = OpenFileDialog1.FileName
-                Me.ShowPhoto1()
+                photo.Text = OpenFileDialog1.FileName
+                Me.ShowPhoto()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error Opening Photo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub ShowPhoto1()
-        If Label1.Text <> "" Then
+    Private Sub ShowPhoto()
+        If photo.Text <> "" Then
             Try
                 ' Image.FromFile keeps the file open while the image is shown, so the image shown
                 ' before is disposed.
                 Dim oldPhoto As Image = Picturephoto.Image
-                Picturephoto.Image = Image.FromFile(Label1.Text)
+                Picturephoto.Image = Image.FromFile(photo.Text)
                 If oldPhoto IsNot Nothing Then oldPhoto.Dispose()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "خطا در بارگذاری عکس", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -81,7 +81,7 @@ Public Class Admission
         ' selections stay.
         If MsgBox("آیا می خواهید جزئیات ذخیره شوند؟", MsgBoxStyle.OkCancel, Me.Text) = vbOK Then
             ' The checks run in form order, and only the first missing field is reported. The
-            ' hidden labels gender, batch, member, feesmode and Label1 are "" until a choice is
+            ' hidden labels gender, batch, member, feesmode and photo are "" until a choice is
             ' made.
             If Txtname.Text = "" Then
                 MsgBox("لطفا نام عضو را وارد کنید", MsgBoxStyle.Exclamation, Me.Text)
@@ -99,7 +99,7 @@ Public Class Admission
                 MsgBox("لطفا نوع عضو را انتخاب کنید", MsgBoxStyle.Exclamation, Me.Text)
             ElseIf Lblworkoutlist.Text = "" Then
                 MsgBox("لطفا تمرین عضو را از گزینه ها انتخاب کنید", MsgBoxStyle.Exclamation, Me.Text)
-            ElseIf Label1.Text = "" Then
+            ElseIf photo.Text = "" Then
                 MsgBox("لطفا یک عکس را بارگذاری کنید", MsgBoxStyle.Exclamation, Me.Text)
             ElseIf feesmode.Text = "" Then
                 MsgBox("لطفا نوع شهریه عضو را انتخاب کنید", MsgBoxStyle.Exclamation, Me.Text)
@@ -112,7 +112,7 @@ Public Class Admission
                     ' table's column order: ID, name, gender, address, contno1, contno2, A_date,
                     ' Batch, member, workout, photo, feesmode, fees, receiptno, birthdate, height,
                     ' weight. ComboBox1_SelectedIndexChanged reads the same positions 0 to 16.
-                    For Each value As Object In New Object() {Val(Label2.Text), Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Text, batch.Text, member.Text, Lblworkoutlist.Text, Label1.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, CStr(Datetimebirth.Value), Txtheight.Text, Txtweight.Text}
+                    For Each value As Object In New Object() {Val(Label2.Text), Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Text, batch.Text, member.Text, Lblworkoutlist.Text, photo.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, CStr(Datetimebirth.Value), Txtheight.Text, Txtweight.Text}
                         cmdAdmission.Parameters.AddWithValue("?", value)
                     Next
                     om.Open()
@@ -492,7 +492,7 @@ Public Class Admission
                 Datetimeadmin.Value = omread1(6)
                 Txtreceiptno.Text = omread1(13)
                 Txtfeesans.Text = omread1(12)
-                Label1.Text = omread1(10)
+                photo.Text = omread1(10)
                 Txtheight.Text = omread1(15)
                 Txtweight.Text = omread1(16)
 
@@ -526,8 +526,8 @@ Public Class Admission
 
             End While
             ' This runs after the loop so that the photo path of the last row read is used. If the
-            ' file is missing, ShowPhoto1 reports the error.
-            ShowPhoto1()
+            ' file is missing, ShowPhoto reports the error.
+            ShowPhoto()
             omread1.Close()
             om.Close()
 
@@ -546,7 +546,7 @@ Public Class Admission
             ' must list the SET columns in this exact order, with the ID last for the WHERE
             ' clause.
             Dim cmdUpdate As New OleDb.OleDbCommand("Update admission set M_name=?,gender=?,address=?,contno1=?,contno2=?,A_date=?,Batch=?,member=?,workout=?,photo=?,feesmode=?,fees=?,receiptno=?,birthdate=?,height=?,weight=? where ID=?", om)
-            For Each value As Object In New Object() {Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Value.Date, batch.Text, member.Text, Lblworkoutlist.Text, Label1.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, Datetimebirth.Value, Txtheight.Text, Txtweight.Text, Val(Label2.Text)}
+            For Each value As Object In New Object() {Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Value.Date, batch.Text, member.Text, Lblworkoutlist.Text, photo.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, Datetimebirth.Value, Txtheight.Text, Txtweight.Text, Val(Label2.Text)}
                 cmdUpdate.Parameters.AddWithValue("?", value)
             Next
             om.Open()

@@ -115,7 +115,7 @@ Public Class FormInputTests
             Dim photo As String = NewPhoto(format)
             ChooseFile(form.OpenFileDialog1, photo)
             form.Btnbrowse.PerformClick()
-            Assert.Equal(photo, form.Label1.Text)
+            Assert.Equal(photo, form.photo.Text)
             Assert.Equal(format.Guid, form.Picturephoto.Image.RawFormat.Guid)
         Next
         form.Dispose()

@@ -11,7 +11,7 @@ Public Class MemberRecordTests
         End Using
         Assert.True(form.IsDisposed)
         Dim admission As Object() = Assert.Single(Rows("Select * from admission", 17))
-        Assert.Equal(New Object() {1L, "Ali Rezaei", "Male", "Tehran", "0912345678", "0211234567", "15/12/2024", "AM", "New", "Gym", form.Label1.Text, "Monthly", "300000", "55", "20/05/1990", "180", "75"}, admission)
+        Assert.Equal(New Object() {1L, "Ali Rezaei", "Male", "Tehran", "0912345678", "0211234567", "15/12/2024", "AM", "New", "Gym", form.photo.Text, "Monthly", "300000", "55", "20/05/1990", "180", "75"}, admission)
         Assert.Equal(New Object() {1L, "Ali Rezaei", "01/01/2025"}, Assert.Single(Rows("Select * from extrafees", 3)))
         form = OpenForm()
         Assert.Equal("2", form.Label2.Text)
@@ -27,7 +27,7 @@ Public Class MemberRecordTests
             Assert.Equal("لطفا نام عضو را وارد کنید", answers.Texts(1))
         End Using
         FillMember(form, "Ali Rezaei")
-        form.Label1.Text = ""
+        form.photo.Text = ""
         Using answers As New MessageBoxAnswers("OK", "OK")
             form.Btnnew.PerformClick()
             Assert.Equal("لطفا یک عکس را بارگذاری کنید", answers.Texts(1))
