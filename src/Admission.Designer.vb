@@ -89,7 +89,7 @@ Partial Class Admission
         Me.Btnedit = New System.Windows.Forms.Button()
         Me.Btnnew = New System.Windows.Forms.Button()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Lblformno = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.GroupBox12 = New System.Windows.Forms.GroupBox()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -797,13 +797,13 @@ Partial Class Admission
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
-        'Label2
+        'Lblformno
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Location = New System.Drawing.Point(932, 24)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(0, 13)
-        Me.Label2.TabIndex = 5
+        Me.Lblformno.AutoSize = True
+        Me.Lblformno.Location = New System.Drawing.Point(932, 24)
+        Me.Lblformno.Name = "Lblformno"
+        Me.Lblformno.Size = New System.Drawing.Size(0, 13)
+        Me.Lblformno.TabIndex = 5
         '
         'Label3
         '
@@ -864,7 +864,7 @@ Partial Class Admission
         Me.ClientSize = New System.Drawing.Size(980, 598)
         Me.Controls.Add(Me.GroupBox12)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Lblformno)
         Me.Controls.Add(Me.GroupBox10)
         Me.Controls.Add(Me.GroupBox6)
         Me.Controls.Add(Me.GroupBox7)
@@ -960,7 +960,7 @@ Partial Class Admission
     Friend WithEvents batch As System.Windows.Forms.Label
     Friend WithEvents member As System.Windows.Forms.Label
     Friend WithEvents feesmode As System.Windows.Forms.Label
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Lblformno As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Datetimenextfees As System.Windows.Forms.DateTimePicker
     Friend WithEvents Datetimebirth As System.Windows.Forms.DateTimePicker

@@ -9,14 +9,14 @@ Public Class Admission
         Try
             Dim ocountform As New OleDb.OleDbCommand("Select * from admission", om)
             om.Open()
-            ' Every row is read and Label2 keeps column 0 of the last row returned, so the next
-            ' form number is that row's ID plus 1. On an empty table, Label2 stays "", Val gives
+            ' Every row is read and Lblformno keeps column 0 of the last row returned, so the next
+            ' form number is that row's ID plus 1. On an empty table, Lblformno stays "", Val gives
             ' 0, and the first form number is 1.
             Dim oforms As OleDb.OleDbDataReader = ocountform.ExecuteReader()
             While oforms.Read
-                Label2.Text = oforms(0)
+                Lblformno.Text = oforms(0)
             End While
-            Label2.Text = Val(Label2.Text) + 1
+            Lblformno.Text = Val(Lblformno.Text) + 1
             oforms.Close()
             om.Close()
 
@@ -112,7 +112,7 @@ Public Class Admission
                     ' table's column order: ID, name, gender, address, contno1, contno2, A_date,
                     ' Batch, member, workout, photo, feesmode, fees, receiptno, birthdate, height,
                     ' weight. ComboBox1_SelectedIndexChanged reads the same positions 0 to 16.
-                    For Each value As Object In New Object() {Val(Label2.Text), Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Text, batch.Text, member.Text, Lblworkoutlist.Text, photo.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, CStr(Datetimebirth.Value), Txtheight.Text, Txtweight.Text}
+                    For Each value As Object In New Object() {Val(Lblformno.Text), Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Text, batch.Text, member.Text, Lblworkoutlist.Text, photo.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, CStr(Datetimebirth.Value), Txtheight.Text, Txtweight.Text}
                         cmdAdmission.Parameters.AddWithValue("?", value)
                     Next
                     om.Open()
@@ -123,7 +123,7 @@ Public Class Admission
                     ' This runs only after the admission row has been written. The extrafees row
                     ' shares the same ID and stores the next fee date computed by the fee radios.
                     Dim cmdFees As New OleDb.OleDbCommand("Insert into extrafees values(?,?,?)", om)
-                    cmdFees.Parameters.AddWithValue("?", Val(Label2.Text))
+                    cmdFees.Parameters.AddWithValue("?", Val(Lblformno.Text))
                     cmdFees.Parameters.AddWithValue("?", Txtname.Text)
                     cmdFees.Parameters.AddWithValue("?", Datetimenextfees.Text)
                     om.Open()
@@ -472,7 +472,7 @@ Public Class Admission
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        ' New is disabled while a record is loaded, because Label2 now holds an existing ID that
+        ' New is disabled while a record is loaded, because Lblformno now holds an existing ID that
         ' an insert would reuse.
         Btnnew.Enabled = False
         Try
@@ -481,9 +481,9 @@ Public Class Admission
             om.Open()
             Dim omread1 As OleDb.OleDbDataReader = oread1.ExecuteReader()
             ' If several rows share this name, the loop leaves the last row's values on the form.
-            ' Label2 then holds that row's ID, which Button1_Click uses as the update key.
+            ' Lblformno then holds that row's ID, which Button1_Click uses as the update key.
             While omread1.Read()
-                Label2.Text = omread1(0)
+                Lblformno.Text = omread1(0)
                 Txtname.Text = omread1(1)
                 Datetimebirth.Value = omread1(14)
                 Txtaddress.Text = omread1(3)
@@ -546,7 +546,7 @@ Public Class Admission
             ' must list the SET columns in this exact order, with the ID last for the WHERE
             ' clause.
             Dim cmdUpdate As New OleDb.OleDbCommand("Update admission set M_name=?,gender=?,address=?,contno1=?,contno2=?,A_date=?,Batch=?,member=?,workout=?,photo=?,feesmode=?,fees=?,receiptno=?,birthdate=?,height=?,weight=? where ID=?", om)
-            For Each value As Object In New Object() {Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Value.Date, batch.Text, member.Text, Lblworkoutlist.Text, photo.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, Datetimebirth.Value, Txtheight.Text, Txtweight.Text, Val(Label2.Text)}
+            For Each value As Object In New Object() {Txtname.Text, gender.Text, Txtaddress.Text, Txtpno.Text, Txtpno2.Text, Datetimeadmin.Value.Date, batch.Text, member.Text, Lblworkoutlist.Text, photo.Text, feesmode.Text, Txtfeesans.Text, Txtreceiptno.Text, Datetimebirth.Value, Txtheight.Text, Txtweight.Text, Val(Lblformno.Text)}
                 cmdUpdate.Parameters.AddWithValue("?", value)
             Next
             om.Open()
@@ -557,7 +557,7 @@ Public Class Admission
             ' Only the member name is copied to extrafees, and the due date is unchanged.
             Dim cmdFeesUpdate As New OleDb.OleDbCommand("Update extrafees set Member_Name=? where ID=?", om)
             cmdFeesUpdate.Parameters.AddWithValue("?", Txtname.Text)
-            cmdFeesUpdate.Parameters.AddWithValue("?", Val(Label2.Text))
+            cmdFeesUpdate.Parameters.AddWithValue("?", Val(Lblformno.Text))
             om.Open()
             cmdFeesUpdate.ExecuteNonQuery()
             om.Close()

@@ -14,7 +14,7 @@ Public Class MemberRecordTests
         Assert.Equal(New Object() {1L, "Ali Rezaei", "Male", "Tehran", "0912345678", "0211234567", "15/12/2024", "AM", "New", "Gym", form.photo.Text, "Monthly", "300000", "55", "20/05/1990", "180", "75"}, admission)
         Assert.Equal(New Object() {1L, "Ali Rezaei", "01/01/2025"}, Assert.Single(Rows("Select * from extrafees", 3)))
         form = OpenForm()
-        Assert.Equal("2", form.Label2.Text)
+        Assert.Equal("2", form.Lblformno.Text)
         form.Dispose()
     End Sub
 
@@ -92,7 +92,7 @@ Public Class MemberRecordTests
         SaveNewMember("Ali Rezaei", "Tehran")
         SaveNewMember("Ali Rezaei", "Shiraz")
         Dim form As Admission = PickMember("Ali Rezaei")
-        Assert.Equal("2", form.Label2.Text)
+        Assert.Equal("2", form.Lblformno.Text)
         Assert.Equal("Shiraz", form.Txtaddress.Text)
         Assert.Equal({"Ali Rezaei", "0912345678", "0211234567", "55", "300000", "180", "75"}, {form.Txtname.Text, form.Txtpno.Text, form.Txtpno2.Text, form.Txtreceiptno.Text, form.Txtfeesans.Text, form.Txtheight.Text, form.Txtweight.Text})
         Assert.True(form.Radiomale.Checked And form.Radioam.Checked And form.Radionewmember.Checked)
